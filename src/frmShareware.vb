@@ -12,7 +12,7 @@ Public Class frmShareware
 
     Private Sub ButtonX2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX2.Click
         ' Shown modeless with MainForm as owner, so it stays open after this dialog closes.
-        frmBestellung.Show(MainForm)
+        frmPayPal.Show(MainForm)
         Me.Close()
     End Sub
 
