@@ -8,7 +8,7 @@ Public Class frmCopyright
         ' Replaces the designer placeholder version on every load.
         LabelX3.Text = Application.ProductVersion
         ' Shows the ribbon component's version, not the application's.
-        LabelX10.Text = MainForm.RibbonControl1.ProductName + " " + "Version" + ": " + MainForm.RibbonControl1.ProductVersion
+        LabelX10.Text = MainForm.RibbonControl1.ProductName + " Version: " + MainForm.RibbonControl1.ProductVersion
         ' Only an exact match of the saved license code with Liz shows the WAV-module text; every
         ' other value falls back to plain freeware.
         If My.Settings.Lizenzcode = Liz Then
